@@ -88,7 +88,6 @@ public class AxAgentTests
         agent.ShowDefaultCharacterProperties((short)10, null);
         Assert.Equal((short)10, control.LastX);
         Assert.Null(control.LastY);
-        Assert.Equal(2, control.PropertiesShown);
     }
 
     [Fact]

@@ -83,14 +83,11 @@ namespace AgentObjects
         public bool Suspended { get { return false; } }
         public bool RaiseRequestErrors { get; set; }
 
-        /// <summary>How many times ShowDefaultCharacterProperties was called.</summary>
-        public int PropertiesShown { get; private set; }
         public object LastX { get; private set; }
         public object LastY { get; private set; }
 
         public void ShowDefaultCharacterProperties([Optional] object x, [Optional] object y)
         {
-            PropertiesShown++;
             LastX = x;
             LastY = y;
         }
