@@ -223,8 +223,7 @@ public class AxAgent: AxHost {
                 Type.Missing};
         // The call goes through reflection on IAgentCtlEx. The two-argument overload below calls
         // the interface directly.
-        Type targetType = typeof(AgentObjects.IAgentCtlEx);
-        System.Reflection.MethodInfo methodInfo =targetType.GetMethod("ShowDefaultCharacterProperties");
+        System.Reflection.MethodInfo methodInfo = typeof(AgentObjects.IAgentCtlEx).GetMethod("ShowDefaultCharacterProperties");
         // Any exception thrown by the control arrives wrapped in a TargetInvocationException, not
         // as the original exception.
         methodInfo.Invoke(ocx, paramsArray);
